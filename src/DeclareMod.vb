@@ -258,16 +258,16 @@ Module DeclareMod
     'Server Functions for validitor and recorders
 
 
-    Public Declare Function SendCurrentBeatToWeb Lib "AlreLioDll.Dll" (ByRef RetTxt As String) As Int32
+    Public Declare Function SendCurrentBeatToWeb Lib "AlreLioDll.Dll" (<MarshalAs(UnmanagedType.LPStr)> ByRef RetTxt As String) As Int32
 
     ''' <summary>
     ''' Plain Declare, so these strings are converted to ANSI on the way in and on the way back.
     ''' </summary>
-    Public Declare Function GetServerResponce Lib "AlreLioDll.Dll" (ByRef SendData As String, SendLength As Int32, ByRef RevieveData As String, ByRef ReceiveLength As Int32) As Int32
+    Public Declare Function GetServerResponce Lib "AlreLioDll.Dll" (<MarshalAs(UnmanagedType.LPStr)> ByRef SendData As String, SendLength As Int32, <MarshalAs(UnmanagedType.LPStr)> ByRef RevieveData As String, ByRef ReceiveLength As Int32) As Int32
 
-    Public Declare Function OpenEncText Lib "AlreLioDll.Dll" (ByRef InputTx As String, ByRef OutTx As String, ByRef OutLen As Int32) As Int32
+    Public Declare Function OpenEncText Lib "AlreLioDll.Dll" (<MarshalAs(UnmanagedType.LPStr)> ByRef InputTx As String, <MarshalAs(UnmanagedType.LPStr)> ByRef OutTx As String, ByRef OutLen As Int32) As Int32
 
-    Public Declare Function CloseEncText Lib "AlreLioDll.Dll" (ByRef InputTx As String, ByRef OutTx As String, ByRef OutLen As Int32) As Int32
+    Public Declare Function CloseEncText Lib "AlreLioDll.Dll" (<MarshalAs(UnmanagedType.LPStr)> ByRef InputTx As String, <MarshalAs(UnmanagedType.LPStr)> ByRef OutTx As String, ByRef OutLen As Int32) As Int32
 
     '----------------------------------------------------------------------------------
     'Create color palette in dll

@@ -1,0 +1,6 @@
+''' <summary>
+''' Hidden again by MainFrm.SplashTimer_Tick.
+''' </summary>
+Public NotInheritable Class SplashScreenFrm
+
+End Class

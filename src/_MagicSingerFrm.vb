@@ -1,0 +1,6 @@
+''' <summary>
+''' Holds the magic singer view; MainFrm takes its ParantPanel in under the singer toolbar.
+''' </summary>
+Public Class _MagicSingerFrm
+
+End Class
