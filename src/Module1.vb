@@ -32,9 +32,11 @@ Module Module1
             Case DialogResult.No : StartMode = MainModeEnum.TestWindow
             Case Else : StartMode = MainModeEnum.Singer
         End Select
-        ' MainFrm's constructor sets Singer, so the main form is made here and the choice set
-        ' after it; MainFrm_Load then opens that mode.
-        If MainFrm IsNot Nothing Then CurrentMainMode = StartMode
+        ' MainFrm's constructor sets Singer, so the main form is made here (a default instance
+        ' compared with Nothing is not made) and the choice set after it; MainFrm_Load then opens
+        ' that mode.
+        Dim StartFrm As MainFrm = MainFrm
+        CurrentMainMode = StartMode
 #End If
     End Sub
 

@@ -54,12 +54,12 @@ Module Session
     End Function
 
     ''' <summary>
-    ''' Starts as the program does, the debug chooser answered by Choice (Songster when none is
+    ''' Starts as the program does, the debug chooser answered by Choose (Songster when none is
     ''' given), as a returning user unless FirstRun, and shows the main window.
     ''' </summary>
-    Function Start(Optional Choice As Func(Of DebugFrm, Button) = Nothing, Optional FirstRun As Boolean = False) As MainFrm
-        If Choice Is Nothing Then Choice = Function(F) F.SongsterBtn
-        Answering(Of DebugFrm)(Sub(F) Choice(F).PerformClick(), AddressOf Module1.ApplicationStartup)
+    Function Start(Optional Choose As Action(Of DebugFrm) = Nothing, Optional FirstRun As Boolean = False) As MainFrm
+        If Choose Is Nothing Then Choose = Sub(F) F.SongsterBtn.PerformClick()
+        Answering(Of DebugFrm)(Choose, AddressOf Module1.ApplicationStartup)
         If Not FirstRun Then
             GeneralSettingReg.SetValue("RandomID", "1")
             GeneralSettingReg.SetValue("IntroHelpShownDemo", "6")
