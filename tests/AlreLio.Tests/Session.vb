@@ -21,9 +21,13 @@ Module Session
     ''' Runs Work while a timer hands the first visible form of exactly type T to Answer.
     ''' </summary>
     Sub Answering(Of T As Form)(Answer As Action(Of T), Work As Action)
+        Answering(Function(F) F.GetType() Is GetType(T), Sub(F) Answer(CType(F, T)), Work)
+    End Sub
+
+    Sub Answering(Which As Func(Of Form, Boolean), Answer As Action(Of Form), Work As Action)
         Dim Tmr As New Timer With {.Interval = 50}
         AddHandler Tmr.Tick, Sub()
-                                 Dim Frm = FindForm(Function(F) F.GetType() Is GetType(T))
+                                 Dim Frm = FindForm(Which)
                                  If Frm IsNot Nothing Then
                                      Tmr.Stop()
                                      Answer(Frm)
