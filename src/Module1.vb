@@ -72,7 +72,8 @@ Module Module1
         _BeatsLocalFrm.MainPanel.Visible = (Mode = MainModeEnum.MyBeats)
         If Mode = MainModeEnum.MyBeats Then _BeatsLocalFrm.MainPanel.BringToFront()
 
-        If Mode = MainModeEnum.TestWindow Then TestContainerFrm.Show()
+        ' Owned by the main window, so the test window stays in front of it.
+        If Mode = MainModeEnum.TestWindow Then TestContainerFrm.Show(MainFrm)
     End Sub
 
     ''' <summary>

@@ -211,11 +211,14 @@ int OpenProject(uint16_t **file_name)
 {
     char path[4096];
     FILE *f;
+    int ok;
     path_from_utf16(*file_name, path, sizeof path);
     f = fopen(path, "rb");
     if (!f) return 0;
+    while (fgetc(f) != EOF);
+    ok = !ferror(f);
     fclose(f);
-    return 1;
+    return ok;
 }
 
 int SaveProject(uint16_t **file_name)
