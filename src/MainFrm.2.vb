@@ -493,6 +493,10 @@ Partial Public Class MainFrm
         HilightPic.Size = New System.Drawing.Size(sender.Width + 4, sender.Height + 4)
         HilightPic.Left = sender.Left - 2
         HilightPic.Top = sender.Top - 2
+        ' Behind the hovered control, so the control keeps the pointer. In front of it, the frame
+        ' took the pointer: the control's MouseLeave hid the frame, its MouseEnter showed it again,
+        ' over and over, and a click could land on the frame.
+        TopSingerPanel.Controls.SetChildIndex(HilightPic, TopSingerPanel.Controls.GetChildIndex(sender, False) + 1)
         HilightPic.Visible = True
     End Sub
     Private Sub HideilightBorder_OnMouseLeave(sender As Object, e As EventArgs) Handles FileNewBtnPic.MouseLeave, FileOpenBtnPic.MouseLeave, FileSaveBtnPic.MouseLeave, FileSaveAsBtnPic.MouseLeave, MagicBtnPic.MouseLeave,

@@ -93,11 +93,16 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' Where no browser can be started, nothing more happens and the caller goes on.
+    ''' Where no browser can be started, nothing more happens and the caller goes on. On Linux the
+    ''' address goes to xdg-open, the desktop's opener, which follows $BROWSER.
     ''' </summary>
     Public Sub OpenUrlInDefaultBrowser(ByVal Url As String)
         Try
-            Process.Start(Url)
+            If Runtime.InteropServices.RuntimeInformation.IsOSPlatform(Runtime.InteropServices.OSPlatform.Linux) Then
+                Process.Start("xdg-open", Url)
+            Else
+                Process.Start(Url)
+            End If
         Catch ex As Exception
         End Try
     End Sub

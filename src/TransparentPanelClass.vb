@@ -16,6 +16,9 @@ Imports System.Drawing.Drawing2D
         ' drawn.
         Me.SetStyle(ControlStyles.UserPaint Or ControlStyles.Opaque Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.ResizeRedraw, True)
         Me.SetStyle(ControlStyles.OptimizedDoubleBuffer, False)
+        ' Mono paints the panel opaque and gives it the clicks meant for the controls beneath, so
+        ' there it is not shown.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Me.Visible = False
     End Sub
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)

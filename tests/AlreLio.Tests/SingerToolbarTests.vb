@@ -135,6 +135,48 @@ Public Class SingerToolbarTests
     End Sub
 
     <Test>
+    Public Sub DemoLockedButtonTakesThePointerAndShowsTheDemoWindow()
+        ' The transparent panel and, once the pointer is on the button, the hover frame are both
+        ' stacked in front of it. A hidden control takes no pointer, so it is skipped.
+        Dim Button = Frm.FileNewBtnPic, Shown As Integer
+        Dim Centre = Button.Location + New Size(Button.Width \ 2, Button.Height \ 2)
+        Raise(Button, "MouseEnter")
+        Dim Hit = Frm.TopSingerPanel.GetChildAtPoint(Centre, GetChildAtPointSkip.Invisible)
+        Assert.That(Hit, [Is].SameAs(Button))
+
+        Dim ClickShowingDemo = Sub(Target As Control)
+                                   Answering(Of DemoFrm)(Sub(F)
+                                                             Shown += 1
+                                                             F.OK_Button.PerformClick()
+                                                         End Sub,
+                                       Sub() Raise(Target, "Click"))
+                               End Sub
+        ClickShowingDemo(Hit)
+        ' The click put the demo overlay on the button; a click on it shows the demo window again.
+        ClickShowingDemo(Button.GetChildAtPoint(New Point(Button.Width \ 2, Button.Height \ 2)))
+        Assert.That(Shown, [Is].EqualTo(2))
+    End Sub
+
+    <Test>
+    Public Sub DemoWindowLinkGoesToTheDesktopsOpener()
+        ' A stand-in opener, first on PATH, that records the address it is given.
+        Dim Bin = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Dim Opened = IO.Path.Combine(Bin, "opened"), OldPath = Environment.GetEnvironmentVariable("PATH")
+        IO.File.WriteAllText(IO.Path.Combine(Bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > " & Opened & ".part && mv " & Opened & ".part " & Opened & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(Bin, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", Bin & ":" & OldPath)
+        Try
+            Dim Link = Forms.DemoFrm.IxbeLioLnkLbl
+            Raise(Link, "LinkClicked", New LinkLabelLinkClickedEventArgs(Link.Links(0)))
+            Assert.That(PumpUntil(Function() IO.File.Exists(Opened)))
+            Assert.That(IO.File.ReadAllText(Opened), [Is].EqualTo("https://ixbelio.example/songster/app.php?caller=demoapp" & vbLf))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", OldPath)
+            IO.Directory.Delete(Bin, True)
+        End Try
+    End Sub
+
+    <Test>
     Public Sub MarginRowsChangeTheView()
         Dim Margin = Forms._SingerFrm.SingerMarginDxPicBox
         Raise(Margin, "MouseMove", MouseAt(5, 65))
