@@ -552,6 +552,7 @@ Partial Public Class MainFrm
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Module1.SetMainFormMainMode(MainModeEnum.IconMaker)
+        Call MainFormResizeBasedOnMainMode()
     End Sub
 
     Private Sub BeatBackBtnPic_Click(sender As Object, e As EventArgs) Handles BeatBackBtnPic.Click

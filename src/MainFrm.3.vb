@@ -250,6 +250,7 @@ Partial Public Class MainFrm
             CurrentMainMode = MainModeEnum.Singer
         End If
         SetMainFormMainMode(CurrentMainMode)
+        MainFormResizeBasedOnMainMode()
     End Sub
     Private Sub SplashTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SplashTimer.Tick
         SplashScreenFrm.Visible = False

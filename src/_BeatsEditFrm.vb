@@ -9,7 +9,8 @@ Partial Public Class _BeatsEditFrm
     Public Sub New()
 
         ' Both boxes are added before InitializeComponent runs, which then sets the form's client
-        ' size to 800 by 450.
+        ' size to 800 by 450. Below y = 120 the song box takes the left 250 pixels and the edit box
+        ' the rest, so neither covers the other.
         SongBeatsDxPicBox = New MyDirectXPictureBox
         SongBeatsDxPicBox.BackColor = System.Drawing.Color.Black
         SongBeatsDxPicBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
@@ -17,7 +18,7 @@ Partial Public Class _BeatsEditFrm
         SongBeatsDxPicBox.ErrorImage = Nothing
         SongBeatsDxPicBox.InitialImage = Nothing
         SongBeatsDxPicBox.Location = New System.Drawing.Point(0, 120)
-        SongBeatsDxPicBox.Size = New System.Drawing.Size(600, 400)
+        SongBeatsDxPicBox.Size = New System.Drawing.Size(250, 330)
         SongBeatsDxPicBox.TabIndex = 3
         SongBeatsDxPicBox.TabStop = False
         Me.Controls.Add(SongBeatsDxPicBox)
@@ -30,7 +31,7 @@ Partial Public Class _BeatsEditFrm
         EditBeatDxPicBox.ErrorImage = Nothing
         EditBeatDxPicBox.InitialImage = Nothing
         EditBeatDxPicBox.Location = New System.Drawing.Point(250, 120)
-        EditBeatDxPicBox.Size = New System.Drawing.Size(600, 400)
+        EditBeatDxPicBox.Size = New System.Drawing.Size(550, 330)
         EditBeatDxPicBox.TabIndex = 3
         EditBeatDxPicBox.TabStop = False
         Me.Controls.Add(EditBeatDxPicBox)

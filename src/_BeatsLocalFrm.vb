@@ -18,6 +18,7 @@ Public Class _BeatsLocalFrm
     Private Sub CloseBtn_Click(sender As Object, e As EventArgs) Handles CloseBtn.Click
 
         SetMainFormMainMode(MainModeEnum.TracksEdit)
+        MainFormResizeBasedOnMainMode()
 
     End Sub
     Private Sub EncBtn_Click(sender As Object, e As EventArgs) Handles EncBtn.Click
@@ -86,6 +87,7 @@ Public Class _BeatsLocalFrm
     Private Sub PictureBox11_Click(sender As Object, e As EventArgs) Handles PictureBox11.Click
 
         SetMainFormMainMode(MainModeEnum.IconMaker)
+        MainFormResizeBasedOnMainMode()
 
     End Sub
 End Class

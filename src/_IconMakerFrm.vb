@@ -6,6 +6,7 @@ Public Class _IconMakerFrm
     Private Sub CloseBtn_Click(sender As Object, e As EventArgs) Handles CloseBtn.Click
 
         SetMainFormMainMode(MainModeEnum.TracksEdit)
+        MainFormResizeBasedOnMainMode()
 
     End Sub
 End Class

@@ -53,6 +53,18 @@ Public Class StartTests
     End Sub
 
     <Test>
+    Public Sub BeatsEditFormKeepsItsBoxesApartInsideItsClientArea()
+        Using Frm As New _BeatsEditFrm
+            Frm.Show()
+            Dim Song = Frm.SongBeatsDxPicBox, Edit = Frm.EditBeatDxPicBox
+            Dim Centre = Edit.Location + New Size(Edit.Width \ 2, Edit.Height \ 2)
+            Assert.That(Frm.GetChildAtPoint(Centre), [Is].SameAs(Edit))
+            ' Mono scales the form for its own font, which can round an edge a pixel outward.
+            Assert.That(Frm.ClientRectangle.Contains(Rectangle.Inflate(Song.Bounds, -1, -1)) And Frm.ClientRectangle.Contains(Rectangle.Inflate(Edit.Bounds, -1, -1)))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub ClosingAndReopeningRestoresWindowSizeAndPlaySettings()
         Start()
         Forms.MainFrm.WindowState = FormWindowState.Normal
