@@ -34,7 +34,7 @@ Partial Class DebugFrm
         Me.BeatsBtn = New System.Windows.Forms.Button()
         Me.TestBtn = New System.Windows.Forms.Button()
         Me.SongsterBtn = New System.Windows.Forms.Button()
-        Me.MetronimeBtn = New System.Windows.Forms.Button()
+        Me.MetronomeBtn = New System.Windows.Forms.Button()
         Me.TableLayoutPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -177,23 +177,23 @@ Partial Class DebugFrm
         Me.SongsterBtn.Text = "Songster"
         Me.SongsterBtn.UseVisualStyleBackColor = True
         '
-        'MetronimeBtn
+        'MetronomeBtn
         '
-        Me.MetronimeBtn.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MetronimeBtn.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.MetronimeBtn.Location = New System.Drawing.Point(446, 73)
-        Me.MetronimeBtn.Name = "MetronimeBtn"
-        Me.MetronimeBtn.Size = New System.Drawing.Size(134, 27)
-        Me.MetronimeBtn.TabIndex = 4
-        Me.MetronimeBtn.Text = "Metronime"
-        Me.MetronimeBtn.UseVisualStyleBackColor = True
+        Me.MetronomeBtn.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MetronomeBtn.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.MetronomeBtn.Location = New System.Drawing.Point(446, 73)
+        Me.MetronomeBtn.Name = "MetronomeBtn"
+        Me.MetronomeBtn.Size = New System.Drawing.Size(134, 27)
+        Me.MetronomeBtn.TabIndex = 4
+        Me.MetronomeBtn.Text = "Metronime"
+        Me.MetronomeBtn.UseVisualStyleBackColor = True
         '
         'DebugFrm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(629, 388)
-        Me.Controls.Add(Me.MetronimeBtn)
+        Me.Controls.Add(Me.MetronomeBtn)
         Me.Controls.Add(Me.SongsterBtn)
         Me.Controls.Add(Me.TestBtn)
         Me.Controls.Add(Me.BeatsBtn)
@@ -223,6 +223,6 @@ Partial Class DebugFrm
     Friend WithEvents TestBtn As Windows.Forms.Button
     Friend WithEvents Label1 As Windows.Forms.Label
     Friend WithEvents SongsterBtn As Windows.Forms.Button
-    Friend WithEvents MetronimeBtn As Windows.Forms.Button
+    Friend WithEvents MetronomeBtn As Windows.Forms.Button
 
 End Class

@@ -40,7 +40,7 @@ Public NotInheritable Class DebugFrm
         Me.Close()
     End Sub
 
-    Private Sub MetronimeBtn_Click(sender As Object, e As EventArgs) Handles MetronimeBtn.Click
+    Private Sub MetronomeBtn_Click(sender As Object, e As EventArgs) Handles MetronomeBtn.Click
         ' No DialogResult is set here, so this dialog stays open for a choice after the metronome
         ' closes.
         MetronomeFrm.ShowDialog()

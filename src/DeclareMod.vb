@@ -30,8 +30,8 @@ Module DeclareMod
 
 
     '---------------------------------------------------------------------------------------------------------
-    Public DesignedClienWidth As Int32      'This is used when first loading the app, it is set as the 'best' fit window size, screen sizes get normalised to this size for display
-    Public DesignedClienHeight As Int32
+    Public DesignedClientWidth As Int32      'This is used when first loading the app, it is set as the 'best' fit window size, screen sizes get normalised to this size for display
+    Public DesignedClientHeight As Int32
     ''' <summary>
     ''' At 32 x 32 pixels and 4 bytes per pixel, each row is 128 bytes and the pixel data is 4096
     ''' bytes. It is created when the module is first used.
@@ -98,9 +98,9 @@ Module DeclareMod
     ''' Declare Unicode sends strings as UTF-16. The plain Declare lines further down send theirs as
     ''' ANSI, so characters outside the current code page do not survive there.
     ''' </summary>
-    Public Declare Unicode Function SetUserEmail Lib "AlreLioDll.Dll" (ByRef UserEmail As String, Lenght As Int32) As Integer
+    Public Declare Unicode Function SetUserEmail Lib "AlreLioDll.Dll" (ByRef UserEmail As String, Length As Int32) As Integer
 
-    Public Declare Unicode Function SendUserEmail Lib "AlreLioDll.Dll" (ByRef UserEmail As String, Lenght As Int32) As Integer
+    Public Declare Unicode Function SendUserEmail Lib "AlreLioDll.Dll" (ByRef UserEmail As String, Length As Int32) As Integer
 
     Public Declare Function CheckValidity Lib "AlreLioDll.Dll" () As Int32
 
@@ -263,7 +263,7 @@ Module DeclareMod
     ''' <summary>
     ''' Plain Declare, so these strings are converted to ANSI on the way in and on the way back.
     ''' </summary>
-    Public Declare Function GetServerResponce Lib "AlreLioDll.Dll" (<MarshalAs(UnmanagedType.LPStr)> ByRef SendData As String, SendLength As Int32, <MarshalAs(UnmanagedType.LPStr)> ByRef RevieveData As String, ByRef ReceiveLength As Int32) As Int32
+    Public Declare Function GetServerResponce Lib "AlreLioDll.Dll" (<MarshalAs(UnmanagedType.LPStr)> ByRef SendData As String, SendLength As Int32, <MarshalAs(UnmanagedType.LPStr)> ByRef ReceiveData As String, ByRef ReceiveLength As Int32) As Int32
 
     Public Declare Function OpenEncText Lib "AlreLioDll.Dll" (<MarshalAs(UnmanagedType.LPStr)> ByRef InputTx As String, <MarshalAs(UnmanagedType.LPStr)> ByRef OutTx As String, ByRef OutLen As Int32) As Int32
 

@@ -42,7 +42,7 @@ Partial Public Class MainFrm
         Dim RegDoy As Integer
         GetLicenseInfo(MagicLicCode)
 
-        SetProjectTitleToTotleBar()
+        SetProjectTitleToTitleBar()
 
         SetInitialWindowSizeAndLocation()
         TrackScreenCreate()
@@ -171,40 +171,40 @@ Partial Public Class MainFrm
             MinimumHt = BeatEditPanelHeight + TopTrackPanelHeight + 100
             If ClientWd < 500 Then ClientWd = 500
             If ClientHt < MinimumHt Then ClientHt = MinimumHt
-            DesignedClienWidth = ClientWd
-            DesignedClienHeight = ClientHt
+            DesignedClientWidth = ClientWd
+            DesignedClientHeight = ClientHt
             'the code below sets the entire portion of the mainwindow that contains the four child parts
             'including the common TopTrackPanel
-            TopTrackPanel.Width = DesignedClienWidth
-            TopBeatEditPanel.Width = DesignedClienWidth
-            TopSingerPanel.Width = DesignedClienWidth
+            TopTrackPanel.Width = DesignedClientWidth
+            TopBeatEditPanel.Width = DesignedClientWidth
+            TopSingerPanel.Width = DesignedClientWidth
 
             '######resize singerform
             'Resize the pictureBoxes of singerform
-            _SingerFrm.SingerMarginDxPicBox.Height = DesignedClienHeight - TopSingerPanelHeight
-            _SingerFrm.SingerDisplayDxPicBox.Width = DesignedClienWidth - _SingerFrm.SingerDisplayDxPicBox.Left
-            _SingerFrm.SingerDisplayDxPicBox.Height = DesignedClienHeight - TopSingerPanelHeight - SingerPlayScaleHeight
+            _SingerFrm.SingerMarginDxPicBox.Height = DesignedClientHeight - TopSingerPanelHeight
+            _SingerFrm.SingerDisplayDxPicBox.Width = DesignedClientWidth - _SingerFrm.SingerDisplayDxPicBox.Left
+            _SingerFrm.SingerDisplayDxPicBox.Height = DesignedClientHeight - TopSingerPanelHeight - SingerPlayScaleHeight
             _SingerFrm.SingerPlayScaleDxPicBox.Width = _SingerFrm.SingerDisplayDxPicBox.Width
 
             '#####resize the magic singerform's members
             'set width and height of parentControl
-            _MagicSingerFrm.ParantPanel.Width = DesignedClienWidth
-            _MagicSingerFrm.ParantPanel.Height = DesignedClienHeight - TopSingerPanel.Height
+            _MagicSingerFrm.ParentPanel.Width = DesignedClientWidth
+            _MagicSingerFrm.ParentPanel.Height = DesignedClientHeight - TopSingerPanel.Height
 
             '#########resize trackform
-            _TracksFrm.TracksDisplayDxPicBox.Width = DesignedClienWidth - _TracksFrm.TracksDisplayDxPicBox.Left
-            _TracksFrm.TracksDisplayDxPicBox.Height = DesignedClienHeight - TopTrackPanelHeight
+            _TracksFrm.TracksDisplayDxPicBox.Width = DesignedClientWidth - _TracksFrm.TracksDisplayDxPicBox.Left
+            _TracksFrm.TracksDisplayDxPicBox.Height = DesignedClientHeight - TopTrackPanelHeight
             _TracksFrm.TracksMarginDxPicBox.Height = _TracksFrm.TracksDisplayDxPicBox.Height
 
             '#########resize beatform
             'resize the beat edit window form
-            _BeatsEditFrm.EditBeatDxPicBox.Width = DesignedClienWidth
-            _BeatsEditFrm.EditBeatDxPicBox.Height = DesignedClienHeight - TopBeatEditPanelHeight
-            _BeatsEditFrm.SongBeatsDxPicBox.Width = DesignedClienWidth
-            _BeatsEditFrm.SongBeatsDxPicBox.Height = DesignedClienHeight - TopBeatEditPanelHeight
+            _BeatsEditFrm.EditBeatDxPicBox.Width = DesignedClientWidth
+            _BeatsEditFrm.EditBeatDxPicBox.Height = DesignedClientHeight - TopBeatEditPanelHeight
+            _BeatsEditFrm.SongBeatsDxPicBox.Width = DesignedClientWidth
+            _BeatsEditFrm.SongBeatsDxPicBox.Height = DesignedClientHeight - TopBeatEditPanelHeight
 
-            StatusDxPicBox.Left = DesignedClienWidth - StatusDxPicBox.Width
-            _BeatsLocalFrm.MainPanel.Size = New System.Drawing.Size(DesignedClienWidth, DesignedClienHeight)
+            StatusDxPicBox.Left = DesignedClientWidth - StatusDxPicBox.Width
+            _BeatsLocalFrm.MainPanel.Size = New System.Drawing.Size(DesignedClientWidth, DesignedClientHeight)
             _IconMakerFrm.MainPanel.Top = TopTrackPanelHeight
             ' Runs last, so the mode-specific layout sees the container sizes set above.
             Call Module1.MainFormResizeBasedOnMainMode()
@@ -499,7 +499,7 @@ Partial Public Class MainFrm
         TopSingerPanel.Controls.SetChildIndex(HilightPic, TopSingerPanel.Controls.GetChildIndex(sender, False) + 1)
         HilightPic.Visible = True
     End Sub
-    Private Sub HideilightBorder_OnMouseLeave(sender As Object, e As EventArgs) Handles FileNewBtnPic.MouseLeave, FileOpenBtnPic.MouseLeave, FileSaveBtnPic.MouseLeave, FileSaveAsBtnPic.MouseLeave, MagicBtnPic.MouseLeave,
+    Private Sub HideHilightBorder_OnMouseLeave(sender As Object, e As EventArgs) Handles FileNewBtnPic.MouseLeave, FileOpenBtnPic.MouseLeave, FileSaveBtnPic.MouseLeave, FileSaveAsBtnPic.MouseLeave, MagicBtnPic.MouseLeave,
                 FileThemeBtnPic.MouseLeave,
                 OpenSourceWaveBtnPic.MouseLeave,
                 SaveWaveBtnPic.MouseLeave,
@@ -528,7 +528,7 @@ Partial Public Class MainFrm
         ' highlight frame.
         sender.BackColor = Color.FromArgb(154, 137, 88)
     End Sub
-    Private Sub HideilightBackground_OnMouseLeave(sender As Object, e As EventArgs) Handles TempoDnBtnPic.MouseLeave,
+    Private Sub HideHilightBackground_OnMouseLeave(sender As Object, e As EventArgs) Handles TempoDnBtnPic.MouseLeave,
                                                                                              TempoUpBtnPic.MouseLeave,
                                                                                              TempoLbl.MouseLeave,
                                                                                              TempoPlusBtnPic.MouseLeave,
@@ -646,7 +646,7 @@ Partial Public Class MainFrm
         Call SingerTrackRepaint()
     End Sub
 
-    Private Sub FieNewBtnPic_Click(sender As Object, e As EventArgs) Handles FileNewBtnPic.Click
+    Private Sub FileNewBtnPic_Click(sender As Object, e As EventArgs) Handles FileNewBtnPic.Click
         Call DeclareMod.SingerIconCommands(2, 0)
         ' The overlay is added before the modal demo dialog opens.
         AddDemoPictureBoxOverlay(FileNewBtnPic)
@@ -661,7 +661,7 @@ Partial Public Class MainFrm
         ' the verification will not happen if this variable is not reset to ""
         ProjectFileTitle = ""
         ProjectFileFolder = ""
-        Call SetProjectTitleToTotleBar()
+        Call SetProjectTitleToTitleBar()
         Call SingerTrackRepaint()
         Call ShowIconsOnProjectOpen(False)
     End Sub
@@ -720,7 +720,7 @@ Partial Public Class MainFrm
         Catch ex As Exception
 
         End Try
-        Call SetProjectTitleToTotleBar()
+        Call SetProjectTitleToTitleBar()
         Call SingerTrackRepaint()
         ' Reads the loaded project's tempo so the tempo label matches the demo.
         Call GetTempo(TempoPerValue)

@@ -38,7 +38,7 @@ Partial Public Class MainFrm
         AddDemoPictureBoxOverlay(FileSaveBtnPic)
         DemoFrm.ShowDialog()
     End Sub
-    Private Sub SetProjectTitleToTotleBar()
+    Private Sub SetProjectTitleToTitleBar()
         Dim Lic As Integer, RetStr As String, ProjName As String, DirCnt As Integer
 
         ' Licence code 1 adds " Demo" to the title and 2 adds " Free"; any other code adds
@@ -57,7 +57,7 @@ Partial Public Class MainFrm
             Me.Text = ProjectFileTitle & " - IxbeLio Songster" & RetStr
         End If
     End Sub
-    Private Sub FieSaveAsBtnPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileSaveAsBtnPic.Click
+    Private Sub FileSaveAsBtnPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileSaveAsBtnPic.Click
         AddDemoPictureBoxOverlay(FileSaveAsBtnPic)
         DemoFrm.ShowDialog()
     End Sub
@@ -113,7 +113,7 @@ Partial Public Class MainFrm
         FileTitle = PathFileName.Substring(InStrRev(PathFileName, "\", , CompareMethod.Binary))
         ProjectFileTitle = FileTitle.Substring(0, InStrRev(FileTitle, ".", , CompareMethod.Binary) - 1)
         ProjectFileFolder = PathFileName.Substring(0, InStrRev(PathFileName, "\", , CompareMethod.Binary) - 1)
-        SetProjectTitleToTotleBar()
+        SetProjectTitleToTitleBar()
     End Function
     Private Sub OpenSourceWaveBtnPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenSourceWaveBtnPic.Click
         SingerIconCommands(2, 0)

@@ -80,10 +80,10 @@ Partial Public Class MainFrm
         _SingerFrm.SingerPlayScaleDxPicBox.BringToFront()
         _SingerFrm.SingerToolTip.UseAnimation = True
 
-        _MagicSingerFrm.ParantPanel.Parent = Me
-        _MagicSingerFrm.ParantPanel.Visible = False
+        _MagicSingerFrm.ParentPanel.Parent = Me
+        _MagicSingerFrm.ParentPanel.Visible = False
         ' This reads TopSingerPanel.Height, so it has to stay after that height is set.
-        _MagicSingerFrm.ParantPanel.Location = New System.Drawing.Point(0, TopSingerPanel.Height)
+        _MagicSingerFrm.ParentPanel.Location = New System.Drawing.Point(0, TopSingerPanel.Height)
 
         _TracksFrm.TracksDisplayDxPicBox.Parent = Me
         _TracksFrm.TracksMarginDxPicBox.Parent = Me

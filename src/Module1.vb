@@ -57,7 +57,7 @@ Module Module1
         _SingerFrm.SingerDisplayDxPicBox.Visible = (Mode = MainModeEnum.Singer)
         _SingerFrm.SingerMarginDxPicBox.Visible = (Mode = MainModeEnum.Singer)
         _SingerFrm.SingerPlayScaleDxPicBox.Visible = (Mode = MainModeEnum.Singer)
-        _MagicSingerFrm.ParantPanel.Visible = (Mode = MainModeEnum.MagicSinger)
+        _MagicSingerFrm.ParentPanel.Visible = (Mode = MainModeEnum.MagicSinger)
 
         MainFrm.TopTrackPanel.Visible = (Mode = MainModeEnum.TracksEdit Or Mode = MainModeEnum.IconMaker)
         _TracksFrm.TracksDisplayDxPicBox.Visible = (Mode = MainModeEnum.TracksEdit)
@@ -81,7 +81,7 @@ Module Module1
     ''' then the resize of the view that the current mode shows.
     ''' </summary>
     Public Sub MainFormResizeBasedOnMainMode()
-        SetDesignedClientSize(DesignedClienWidth, DesignedClienHeight)
+        SetDesignedClientSize(DesignedClientWidth, DesignedClientHeight)
         Select Case CurrentMainMode
             Case MainModeEnum.Singer
                 SingerWindowResize()

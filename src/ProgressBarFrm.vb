@@ -55,7 +55,7 @@ Public Class ProgressBarFrm
         End If
     End Sub
 
-    Private Sub ProgressBar1Frm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub ProgressBarFrm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         UpdateTimer.Enabled = False
         ProgressBar1.Value = 0
     End Sub

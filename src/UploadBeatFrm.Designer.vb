@@ -26,9 +26,9 @@ Partial Class UploadBeatFrm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(UploadBeatFrm))
         Me.OKButton = New System.Windows.Forms.Button()
         Me.ColorPickerPicBox = New System.Windows.Forms.PictureBox()
-        Me.ColorPaltAnglePicBox = New System.Windows.Forms.PictureBox()
+        Me.ColorPaletteAnglePicBox = New System.Windows.Forms.PictureBox()
         CType(Me.ColorPickerPicBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ColorPaltAnglePicBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ColorPaletteAnglePicBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'OKButton
@@ -51,16 +51,16 @@ Partial Class UploadBeatFrm
         Me.ColorPickerPicBox.TabIndex = 1
         Me.ColorPickerPicBox.TabStop = False
         '
-        'ColorPaltAnglePicBox
+        'ColorPaletteAnglePicBox
         '
-        Me.ColorPaltAnglePicBox.Image = CType(resources.GetObject("ColorPaltAnglePicBox.Image"), System.Drawing.Image)
-        Me.ColorPaltAnglePicBox.Location = New System.Drawing.Point(957, 29)
-        Me.ColorPaltAnglePicBox.Name = "ColorPaltAnglePicBox"
-        Me.ColorPaltAnglePicBox.Size = New System.Drawing.Size(160, 20)
-        Me.ColorPaltAnglePicBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.ColorPaltAnglePicBox.TabIndex = 2
-        Me.ColorPaltAnglePicBox.TabStop = False
-        Me.ColorPaltAnglePicBox.Visible = False
+        Me.ColorPaletteAnglePicBox.Image = CType(resources.GetObject("ColorPaletteAnglePicBox.Image"), System.Drawing.Image)
+        Me.ColorPaletteAnglePicBox.Location = New System.Drawing.Point(957, 29)
+        Me.ColorPaletteAnglePicBox.Name = "ColorPaletteAnglePicBox"
+        Me.ColorPaletteAnglePicBox.Size = New System.Drawing.Size(160, 20)
+        Me.ColorPaletteAnglePicBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.ColorPaletteAnglePicBox.TabIndex = 2
+        Me.ColorPaletteAnglePicBox.TabStop = False
+        Me.ColorPaletteAnglePicBox.Visible = False
         '
         'UploadBeatFrm
         '
@@ -68,7 +68,7 @@ Partial Class UploadBeatFrm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.OKButton
         Me.ClientSize = New System.Drawing.Size(1203, 673)
-        Me.Controls.Add(Me.ColorPaltAnglePicBox)
+        Me.Controls.Add(Me.ColorPaletteAnglePicBox)
         Me.Controls.Add(Me.ColorPickerPicBox)
         Me.Controls.Add(Me.OKButton)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -80,11 +80,11 @@ Partial Class UploadBeatFrm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Upload Your Beat to Server"
         CType(Me.ColorPickerPicBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ColorPaltAnglePicBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ColorPaletteAnglePicBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents ColorPickerPicBox As PictureBox
-    Friend WithEvents ColorPaltAnglePicBox As PictureBox
+    Friend WithEvents ColorPaletteAnglePicBox As PictureBox
 End Class

@@ -6,7 +6,7 @@ Public NotInheritable Class UploadBeatFrm
     Dim Angle As Integer = 0
 
     Private Sub UploadBeatFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        PalletColor()
+        PaletteColor()
     End Sub
     Private Sub OKButton_Click(sender As Object, e As EventArgs) Handles OKButton.Click
         Me.Close()
@@ -17,7 +17,7 @@ Public NotInheritable Class UploadBeatFrm
 
     End Sub
 
-    Private Sub PalletColor()
+    Private Sub PaletteColor()
         Dim bm_dest As System.Drawing.Bitmap
 
         Const W As Integer = 160
@@ -44,11 +44,11 @@ Public NotInheritable Class UploadBeatFrm
 
         ' The designer loads a starting image from resources, so Image is set here; disposing it
         ' frees the old bitmap before replacement.
-        ColorPaltAnglePicBox.Image.Dispose()
+        ColorPaletteAnglePicBox.Image.Dispose()
 
         ' Display the result.
-        ColorPaltAnglePicBox.Image = bm_dest
-        ColorPaltAnglePicBox.Refresh()
+        ColorPaletteAnglePicBox.Image = bm_dest
+        ColorPaletteAnglePicBox.Refresh()
 
     End Sub
     Private Sub TestRGB(ByVal Angle As Integer)

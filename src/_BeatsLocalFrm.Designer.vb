@@ -45,7 +45,7 @@ Partial Class _BeatsLocalFrm
         Me.BeatCommentText = New System.Windows.Forms.TextBox()
         Me.DecBtn = New System.Windows.Forms.Button()
         Me.EncBtn = New System.Windows.Forms.Button()
-        Me.RecieveTxt = New System.Windows.Forms.TextBox()
+        Me.ReceiveTxt = New System.Windows.Forms.TextBox()
         Me.DecTxt = New System.Windows.Forms.TextBox()
         Me.SendTxt = New System.Windows.Forms.TextBox()
         Me.SrcTxt = New System.Windows.Forms.TextBox()
@@ -76,7 +76,7 @@ Partial Class _BeatsLocalFrm
         Me.MainPanel.Controls.Add(Me.BeatCommentText)
         Me.MainPanel.Controls.Add(Me.DecBtn)
         Me.MainPanel.Controls.Add(Me.EncBtn)
-        Me.MainPanel.Controls.Add(Me.RecieveTxt)
+        Me.MainPanel.Controls.Add(Me.ReceiveTxt)
         Me.MainPanel.Controls.Add(Me.DecTxt)
         Me.MainPanel.Controls.Add(Me.SendTxt)
         Me.MainPanel.Controls.Add(Me.SrcTxt)
@@ -319,13 +319,13 @@ Partial Class _BeatsLocalFrm
         Me.EncBtn.Text = "Enc"
         Me.EncBtn.UseVisualStyleBackColor = True
         '
-        'RecieveTxt
+        'ReceiveTxt
         '
-        Me.RecieveTxt.Location = New System.Drawing.Point(12, 501)
-        Me.RecieveTxt.Multiline = True
-        Me.RecieveTxt.Name = "RecieveTxt"
-        Me.RecieveTxt.Size = New System.Drawing.Size(820, 424)
-        Me.RecieveTxt.TabIndex = 2
+        Me.ReceiveTxt.Location = New System.Drawing.Point(12, 501)
+        Me.ReceiveTxt.Multiline = True
+        Me.ReceiveTxt.Name = "ReceiveTxt"
+        Me.ReceiveTxt.Size = New System.Drawing.Size(820, 424)
+        Me.ReceiveTxt.TabIndex = 2
         '
         'DecTxt
         '
@@ -400,7 +400,7 @@ Partial Class _BeatsLocalFrm
     Friend WithEvents MainPanel As Panel
     Friend WithEvents WebAddBeatBtn As Button
     Friend WithEvents CloseBtn As Button
-    Friend WithEvents RecieveTxt As TextBox
+    Friend WithEvents ReceiveTxt As TextBox
     Friend WithEvents DecTxt As TextBox
     Friend WithEvents SendTxt As TextBox
     Friend WithEvents SrcTxt As TextBox

@@ -24,57 +24,57 @@ Public Class _BeatsLocalFrm
     Private Sub EncBtn_Click(sender As Object, e As EventArgs) Handles EncBtn.Click
 
 
-        Dim intx As Integer
+        Dim OutLen As Integer
 
-        Dim strs As String
+        Dim OutTx As String
 
-        Dim strt As String
+        Dim InputTx As String
 
-        strs = Space(1000)
+        OutTx = Space(1000)
 
-        strt = SrcTxt.Text
+        InputTx = SrcTxt.Text
 
-        CloseEncText(strt, strs, intx)
+        CloseEncText(InputTx, OutTx, OutLen)
 
-        ' Keeps the first intx characters; a count below zero or above the 1000-character buffer
+        ' Keeps the first OutLen characters; a count below zero or above the 1000-character buffer
         ' throws.
-        RecieveTxt.Text = strs.Substring(0, intx)
+        ReceiveTxt.Text = OutTx.Substring(0, OutLen)
 
-        SendTxt.Text = intx.ToString
+        SendTxt.Text = OutLen.ToString
 
     End Sub
     Private Sub DecBtn_Click(sender As Object, e As EventArgs) Handles DecBtn.Click
 
-        Dim strc As String
+        Dim InputTx As String
 
-        Dim strs As String
+        Dim OutTx As String
 
-        Dim stri As Integer
+        Dim OutLen As Integer
 
 
-        strc = RecieveTxt.Text
+        InputTx = ReceiveTxt.Text
 
-        strs = Space(1000)
+        OutTx = Space(1000)
 
-        OpenEncText(strc, strs, stri)
+        OpenEncText(InputTx, OutTx, OutLen)
 
-        ' Same rule: stri must lie between 0 and 1000. The count follows on its own line.
-        DecTxt.Text = strs.Substring(0, stri) & vbNewLine & stri.ToString
+        ' Same rule: OutLen must lie between 0 and 1000. The count follows on its own line.
+        DecTxt.Text = OutTx.Substring(0, OutLen) & vbNewLine & OutLen.ToString
 
     End Sub
     Private Sub WebAddBeatBtn_Click(sender As Object, e As EventArgs) Handles WebAddBeatBtn.Click
 
-        Dim strc As String
+        Dim RetTxt As String
 
         ' ShowDialog blocks, so the beat is sent only after this form closes.
         UploadBeatFrm.ShowDialog()
 
-        strc = Space(200000)
+        RetTxt = Space(200000)
 
-        SendCurrentBeatToWeb(strc)
+        SendCurrentBeatToWeb(RetTxt)
 
         ' Trim drops the unused space padding of the 200000-character buffer.
-        DecTxt.Text = strc.Trim
+        DecTxt.Text = RetTxt.Trim
 
     End Sub
     Private Sub FilBtn_Click(sender As Object, e As EventArgs) Handles FilBtn.Click

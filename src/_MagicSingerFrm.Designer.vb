@@ -22,28 +22,28 @@ Partial Class _MagicSingerFrm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.ParantPanel = New System.Windows.Forms.Panel()
+        Me.ParentPanel = New System.Windows.Forms.Panel()
         Me.SuspendLayout()
         '
-        'ParantPanel
+        'ParentPanel
         '
-        Me.ParantPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(68, Byte), Integer), CType(CType(114, Byte), Integer), CType(CType(196, Byte), Integer))
-        Me.ParantPanel.Location = New System.Drawing.Point(0, 0)
-        Me.ParantPanel.Name = "ParantPanel"
-        Me.ParantPanel.Size = New System.Drawing.Size(800, 450)
-        Me.ParantPanel.TabIndex = 0
+        Me.ParentPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(68, Byte), Integer), CType(CType(114, Byte), Integer), CType(CType(196, Byte), Integer))
+        Me.ParentPanel.Location = New System.Drawing.Point(0, 0)
+        Me.ParentPanel.Name = "ParentPanel"
+        Me.ParentPanel.Size = New System.Drawing.Size(800, 450)
+        Me.ParentPanel.TabIndex = 0
         '
         '_MagicSingerFrm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(800, 450)
-        Me.Controls.Add(Me.ParantPanel)
+        Me.Controls.Add(Me.ParentPanel)
         Me.Name = "_MagicSingerFrm"
         Me.Text = "_MagicSingerFrm"
         Me.ResumeLayout(False)
 
     End Sub
 
-    Friend WithEvents ParantPanel As System.Windows.Forms.Panel
+    Friend WithEvents ParentPanel As System.Windows.Forms.Panel
 End Class

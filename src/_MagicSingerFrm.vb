@@ -1,5 +1,5 @@
 ''' <summary>
-''' Holds the magic singer view; MainFrm takes its ParantPanel in under the singer toolbar.
+''' Holds the magic singer view; MainFrm takes its ParentPanel in under the singer toolbar.
 ''' </summary>
 Public Class _MagicSingerFrm
 

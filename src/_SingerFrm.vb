@@ -83,7 +83,7 @@ Public Class _SingerFrm
     ''' <summary>
     ''' Buttons other than left, right and middle, such as the side buttons, are passed on as 0.
     ''' </summary>
-    Private Sub TracksDisplayDxPicBox_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseDown
+    Private Sub SingerDisplayDxPicBox_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseDown
         ' Find out which button was clicked.
         Dim IntButtonPressed As Integer
         If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -100,7 +100,7 @@ Public Class _SingerFrm
         ' INtButton = 1 - left, 2 - right and 3 - middle
     End Sub
 
-    Private Sub TracksDisplayDxPicBox_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseUp
+    Private Sub SingerDisplayDxPicBox_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseUp
         ' Find out which button was clicked.
         Dim IntButtonPressed As Integer
         If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -130,7 +130,7 @@ Public Class _SingerFrm
     ''' Codes -1 and 2 to 7 pick a cursor. Any other code, including 0 and 1, gives the default
     ''' cursor.
     ''' </summary>
-    Private Sub TracksDisplayDxPicBox_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseMove
+    Private Sub SingerDisplayDxPicBox_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseMove
         Dim IntRetVal As Integer
         IntRetVal = SingerTracksMouseMove(CInt(e.X), CInt(e.Y))
         If IntRetVal = -1 Then
@@ -167,7 +167,7 @@ Public Class _SingerFrm
     ''' Delta is passed through unscaled: positive when the wheel turns away from the user, usually
     ''' in steps of 120 per notch.
     ''' </summary>
-    Private Sub TracksDisplayDxPicBox_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseWheel
+    Private Sub SingerDisplayDxPicBox_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseWheel
         SingerTracksMouseScroll(e.Delta, CInt(e.X), CInt(e.Y))
 
     End Sub

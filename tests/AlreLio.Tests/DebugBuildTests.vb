@@ -13,7 +13,7 @@ Public Class DebugBuildTests
                                                 MetronomeShown = True
                                                 M.Close()
                                             End Sub,
-                     Sub() F.MetronimeBtn.PerformClick())
+                     Sub() F.MetronomeBtn.PerformClick())
                  F.TrackBtn.PerformClick()
              End Sub, MainModeEnum.TracksEdit, Function() Forms._TracksFrm.TracksDisplayDxPicBox.Visible),
             (Sub(F) F.BeatsBtn.PerformClick(), MainModeEnum.MyBeats, Function() Forms._BeatsLocalFrm.MainPanel.Visible),
@@ -39,11 +39,11 @@ Public Class DebugBuildTests
             With Forms._BeatsLocalFrm
                 .SrcTxt.Text = "Beat 1"
                 .EncBtn.PerformClick()
-                Assert.That(.RecieveTxt.Text, [Is].Not.EqualTo("Beat 1"))
+                Assert.That(.ReceiveTxt.Text, [Is].Not.EqualTo("Beat 1"))
                 .DecBtn.PerformClick()
                 Assert.That(.DecTxt.Text, [Is].EqualTo("Beat 1" & vbNewLine & "6"))
 
-                .RecieveTxt.Text = ""
+                .ReceiveTxt.Text = ""
                 .DecBtn.PerformClick()
                 Assert.That(.DecTxt.Text, [Is].EqualTo(vbNewLine & "0"))
             End With
@@ -59,7 +59,7 @@ Public Class DebugBuildTests
         Try
             Answering(Of UploadBeatFrm)(Sub(F)
                                             Raise(F.ColorPickerPicBox, "Click")
-                                            Palette = New Bitmap(F.ColorPaltAnglePicBox.Image)
+                                            Palette = New Bitmap(F.ColorPaletteAnglePicBox.Image)
                                             Picker = New Bitmap(F.ColorPickerPicBox.Image)
                                             F.OKButton.PerformClick()
                                         End Sub,

@@ -45,7 +45,7 @@ Public Class StartTests
             Raise(Forms.MainFrm.MagicBtnPic, "Click")
             Assert.That(CurrentMainMode, [Is].EqualTo(MainModeEnum.Singer))
             Raise(Forms.MainFrm.MagicBtnPic, "Click")
-            Assert.That(Forms._MagicSingerFrm.ParantPanel.Visible And Forms.MainFrm.TopSingerPanel.Visible)
+            Assert.That(Forms._MagicSingerFrm.ParentPanel.Visible And Forms.MainFrm.TopSingerPanel.Visible)
             Assert.That(Forms._SingerFrm.SingerDisplayDxPicBox.Visible Or Forms.MainFrm.TopTrackPanel.Visible, [Is].False)
         Finally
             Finish()
