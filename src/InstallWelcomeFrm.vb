@@ -1,22 +1,18 @@
 Public Class InstallWelcomeFrm
 
     Public Sub WelcomeFillVersionInfo()
-        Dim Frm As Form
         Dim title As String
-        Dim appt As String
 
-        Frm = Me
         ' Access values on the Application object via My.Application
         ' Set the title of the form.
-        appt = My.Application.Info.Title
         ' A Nothing title also equals "" here and falls back to the assembly name.
-        If appt <> "" Then
+        If My.Application.Info.Title <> "" Then
             title = My.Application.Info.Title
         Else
             title = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
         End If
         VersionLbl.Text = "Version: " & My.Application.Info.Version.ToString
-        Frm.Text = title
+        Me.Text = title
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click

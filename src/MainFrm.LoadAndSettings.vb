@@ -1,7 +1,5 @@
 Option Explicit On
 
-Imports AlreLio.MP3Mgr
-
 Partial Public Class MainFrm
     Inherits System.Windows.Forms.Form
 
@@ -245,9 +243,8 @@ Partial Public Class MainFrm
 
             Me.Size = New System.Drawing.Size(WindowWidth, WindowHeight)
             Me.Location = New System.Drawing.Point(WindowLeft, WindowTop)
-            ' 2 is the value of FormWindowState.Maximized, as written by SaveSettings through
-            ' CInt.
-            If TempWindowState = 2 Then
+            ' SaveSettings writes the state as its number, through CInt.
+            If TempWindowState = FormWindowState.Maximized Then
                 Me.WindowState = FormWindowState.Maximized
             Else
                 Me.WindowState = FormWindowState.Normal

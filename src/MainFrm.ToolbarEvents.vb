@@ -39,7 +39,7 @@ Partial Public Class MainFrm
         DemoFrm.ShowDialog()
     End Sub
     Private Sub SetProjectTitleToTitleBar()
-        Dim Lic As Integer, RetStr As String, ProjName As String, DirCnt As Integer
+        Dim Lic As Integer, RetStr As String
 
         ' Licence code 1 adds " Demo" to the title and 2 adds " Free"; any other code adds
         ' nothing.

@@ -1,7 +1,6 @@
 Public Class MetronomeFrm
 
     Private Sub PlayBtn_Click(sender As System.Object, e As System.EventArgs) Handles PlayBtn.Click
-        Dim KeyA, KeyB, KeyC, Keyd As Integer
         Dim firstBeatKey1, firstBeatKey2, beatKey1, beatKey2, noteKey1, noteKey2 As Integer
         firstBeatKey1 = FirstBeatKey1Num.Value
         firstBeatKey2 = FirstBeatKey2Num.Value
@@ -9,8 +8,6 @@ Public Class MetronomeFrm
         beatKey2 = BeatKey2Num.Value
         noteKey1 = NoteKey1Num.Value
         noteKey2 = NoteKey2Num.Value
-        KeyA = BeatTrackBar.Value
-        KeyB = NoteTrackBar.Value
         SetTempo(TempoPerValue)
         SetMetronomeKeys(firstBeatKey1, firstBeatKey2, beatKey1, beatKey2, noteKey1, noteKey2)
         SetMetronomeOn(1)

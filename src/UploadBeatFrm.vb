@@ -88,7 +88,7 @@ Public NotInheritable Class UploadBeatFrm
         TestRGB(Angle)
         ' Draws with the current value first, then steps by 16: 0, 16 … 240, and 240+16=256 wraps
         ' to 0, giving 16 hues.
-        Angle += &H10
+        Angle += 16
         If Angle > 255 Then
             Angle = 0
         End If

@@ -96,7 +96,7 @@ Public Class _SingerFrm
             IntButtonPressed = 0
         End If
 
-        SingerTracksMouseDown(CInt(e.X), CInt(e.Y), IntButtonPressed)
+        SingerTracksMouseDown(e.X, e.Y, IntButtonPressed)
         ' INtButton = 1 - left, 2 - right and 3 - middle
     End Sub
 
@@ -114,7 +114,7 @@ Public Class _SingerFrm
         End If
 
         Dim IntRetVal As Integer
-        IntRetVal = SingerTracksMouseUp(CInt(e.X), CInt(e.Y), IntButtonPressed)
+        IntRetVal = SingerTracksMouseUp(e.X, e.Y, IntButtonPressed)
         If IntRetVal <> 0 Then
             MsgBox("TracksDisplay Retern Value: " + IntRetVal.ToString)
         End If
@@ -132,7 +132,7 @@ Public Class _SingerFrm
     ''' </summary>
     Private Sub SingerDisplayDxPicBox_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseMove
         Dim IntRetVal As Integer
-        IntRetVal = SingerTracksMouseMove(CInt(e.X), CInt(e.Y))
+        IntRetVal = SingerTracksMouseMove(e.X, e.Y)
         If IntRetVal = -1 Then
             MainFrm.Cursor = Cursors.No
         ElseIf IntRetVal = 2 Then
@@ -168,7 +168,7 @@ Public Class _SingerFrm
     ''' in steps of 120 per notch.
     ''' </summary>
     Private Sub SingerDisplayDxPicBox_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerDisplayDxPicBox.MouseWheel
-        SingerTracksMouseScroll(e.Delta, CInt(e.X), CInt(e.Y))
+        SingerTracksMouseScroll(e.Delta, e.X, e.Y)
 
     End Sub
 
@@ -192,7 +192,7 @@ Public Class _SingerFrm
 
         End If
 
-        SingerMarginMouseDown(CInt(e.X), CInt(e.Y), IntButtonPressed)
+        SingerMarginMouseDown(e.X, e.Y, IntButtonPressed)
         ' INtButton = 1 - left, 2 - right and 3 - middle
     End Sub
 
@@ -210,7 +210,7 @@ Public Class _SingerFrm
         End If
 
         Dim IntRetVal As Integer
-        IntRetVal = SingerMarginMouseUp(CInt(e.X), CInt(e.Y), IntButtonPressed)
+        IntRetVal = SingerMarginMouseUp(e.X, e.Y, IntButtonPressed)
         ' Order matters here: the back action runs first, then the main mode changes, and only
         ' then is the main form resized, because the resize reads the new mode.
         If IntRetVal = 1 Then ' Back Button pressed
@@ -245,7 +245,7 @@ Public Class _SingerFrm
 
     Private Sub SingerMarginDxPicBox_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerMarginDxPicBox.MouseMove
         Dim IntRetVal As Integer
-        IntRetVal = SingerMarginMouseMove(CInt(e.X), CInt(e.Y))
+        IntRetVal = SingerMarginMouseMove(e.X, e.Y)
         MargMouseHoverMode = IntRetVal
         ' Cursor and tooltip are only touched when the hover code changes, so moving within one
         ' spot does not reset the tooltip on every event.
@@ -284,7 +284,7 @@ Public Class _SingerFrm
     End Sub
 
     Private Sub SingerMarginDxPicBox_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerMarginDxPicBox.MouseWheel
-        SingerMarginMouseScroll(e.Delta, CInt(e.X), CInt(e.Y))
+        SingerMarginMouseScroll(e.Delta, e.X, e.Y)
     End Sub
 
     Private Sub SingerMarginDxPicBox_MouseLeave(sender As Object, e As System.EventArgs) Handles SingerMarginDxPicBox.MouseLeave
@@ -319,7 +319,7 @@ Public Class _SingerFrm
 
         ' Play position values are refreshed after the scale has handled the press, so they show
         ' the state it left.
-        SingerPlayMouseDown(CInt(e.X), CInt(e.Y), IntButtonPressed)
+        SingerPlayMouseDown(e.X, e.Y, IntButtonPressed)
         ' INtButton = 1 - left, 2 - right and 3 - middle
         MainFrm.ShowPlayPositionValues()
 
@@ -338,7 +338,7 @@ Public Class _SingerFrm
             IntButtonPressed = 0
         End If
 
-        SingerPlayMouseUp(CInt(e.X), CInt(e.Y), IntButtonPressed)
+        SingerPlayMouseUp(e.X, e.Y, IntButtonPressed)
         MainFrm.ShowPlayPositionValues()
         ' INtButton = 1 - left, 2 - right and 3 - middle
 
@@ -351,7 +351,7 @@ Public Class _SingerFrm
     ''' </summary>
     Private Sub SingerPlayScaleDxPicBox_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SingerPlayScaleDxPicBox.MouseMove
         Dim IntRetVal As Integer
-        IntRetVal = SingerPlayMouseMove(CInt(e.X), CInt(e.Y))
+        IntRetVal = SingerPlayMouseMove(e.X, e.Y)
         If IntRetVal = 1 Then
             SingerPlayScaleDxPicBox.Cursor = Cursors.VSplit
 
