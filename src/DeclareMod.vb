@@ -120,7 +120,6 @@ Module DeclareMod
     Public Declare Function CheckEditedStatus Lib "AlreLioDll.Dll" () As Int32
     '----------------------------------------------------------------
     'Singer Areas
-    'OK
     Public Declare Unicode Function LoadWaveFileToSingerSource Lib "AlreLioDll.Dll" (ByRef WavFile As String) As Int32
 
     Public Declare Unicode Function SaveSingerTrackOutputWav Lib "AlreLioDll.Dll" (ByRef WavFile As String, TrackMode As Int32) As Int32
@@ -129,14 +128,12 @@ Module DeclareMod
 
     '---------------------------------------------------------------------------------------
     'Singer Windows
-    'OK
     Public Declare Function SingerWindowInitilize Lib "AlreLioDll.Dll" (TrkDispHnd As IntPtr, MrgnDispHnd As IntPtr, ScalDispHnd As IntPtr) As Int32
     Public Declare Function SingerWindowResize Lib "AlreLioDll.Dll" () As Int32
     Public Declare Function SingerWindowUnload Lib "AlreLioDll.Dll" () As Int32
     Public Declare Function LoadWaveFileToSingerSourceContinue Lib "AlreLioDll.Dll" () As Int32
     '--------------------------------------------------------------------------------------------------
     'Draw Routines
-    'OK
     Public Declare Function SingerTracksRedraw Lib "AlreLioDll.Dll" () As Int32
 
     '----------------------------------------------------------------------------------------------

@@ -11,7 +11,7 @@ Partial Public Class MainFrm
 #Region "Menu Button Events"
     Private Sub FileOpenBtnPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileOpenBtnPic.Click
         ' DemoMenu and DemoResList are used from index 1 to 5; index 0 is left unused.
-        Dim X As Integer, DemoMenu(5) As MenuItem
+        Dim X As Integer, DemoMenu(DemoCount) As MenuItem
 
         ' The same command as the stop button, so playback stops before a demo is chosen.
         SingerIconCommands(2, 0)
@@ -24,7 +24,7 @@ Partial Public Class MainFrm
         ' The menu is cleared and rebuilt on every click. Each item's Tag holds its 1-based demo
         ' number for the shared click handler.
         OpenDemoContextMenu.MenuItems.Clear()
-        For X = 1 To 5
+        For X = 1 To DemoCount
             DemoMenu(X) = New MenuItem
             DemoMenu(X).Tag = X
             DemoMenu(X).Text = "Open Demo " & X.ToString & " - " & DemoResList(X)

@@ -161,7 +161,7 @@ Partial Public Class MainFrm
         TransparentPanelFromClass.Size = TopSingerPanel.Size
     End Sub
 
-#Region "About and Help functions ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''' "
+#Region "Tempo buttons"
 
     Private TempoIsMoving As Boolean
     Private TempoMoveDirection As Integer
@@ -170,7 +170,7 @@ Partial Public Class MainFrm
 #End Region
 
 
-#Region "About and Help functions ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''' "
+#Region "Demo overlays and theme"
     ''' <summary>
     ''' VB array bounds are inclusive, so OverlayPicList has OverlayPicCount + 1 entries, indices 0
     ''' to 10.

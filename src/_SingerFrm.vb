@@ -32,7 +32,6 @@ Public Class _SingerFrm
     ''' </summary>
     Public Sub New()
 
-        ' New way 
         Me.SingerDisplayDxPicBox = New MyDirectXPictureBox
         Me.SingerDisplayDxPicBox.BackColor = System.Drawing.Color.Black
         Me.SingerDisplayDxPicBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
